@@ -1,0 +1,77 @@
+Imports System.IO
+Imports Ionic.Zip
+
+''' <summary>
+''' Dialog that replaces the stored database and photo folder with the contents of a chosen zip
+''' backup.
+''' </summary>
+Public Class dboxImport
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPO.Click
+        Try
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Close()
+
+            If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+
+                Dim sFilePath As String = OpenFileDialog1.FileName
+
+                Using zip As ZipFile = ZipFile.Read(sFilePath)
+
+                    ' Only a zip holding a root entry named db1.mdb replaces anything; otherwise
+                    ' the current files stay as they are.
+                    If zip.EntryFileNames.Contains("db1.mdb") = True Then
+                        Dim path1 As String = RoamingAppData & "\FolderData\Fotot"
+                        Dim path2 As String = RoamingAppData & "\FolderData\db1.mdb"
+
+                        'delete Fotot folder if exists
+                        If Directory.Exists(path1) Then
+                            ' Old photos go first, so photos missing from the backup do not remain
+                            ' beside the restored ones.
+                            Directory.Delete(path1, True)
+                        End If
+
+                        'delete db1.mdb file if exists
+                        If System.IO.File.Exists(path2) Then
+                            System.IO.File.Delete(path2)
+                        End If
+
+                        ' Entries extract relative to FolderData, so the backup must hold db1.mdb
+                        ' and Fotot at its root.
+                        zip.ExtractAll(RoamingAppData & "\FolderData\")
+                        MsgBox(import, MsgBoxStyle.Information, "")
+
+                    Else
+
+                        MsgBox(importError, MsgBoxStyle.Information, "")
+
+                    End If
+
+                    ' Runs on both outcomes; the form is closed and shown again, sized to the main
+                    ' window.
+                    My.Forms.frmMbarimAbonimi.Close()
+                    My.Forms.frmMbarimAbonimi.Width = My.Forms.MainWindow.Width
+                    My.Forms.frmMbarimAbonimi.Height = My.Forms.MainWindow.Height
+                    My.Forms.frmMbarimAbonimi.Show()
+                    My.Forms.frmMbarimAbonimi.MdiParent = My.Forms.MainWindow
+
+                End Using
+
+            End If
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnullo.Click
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub dboxImport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Language()
+
+
+    End Sub
+End Class
