@@ -164,7 +164,7 @@ Module Module_License
             Dim q As New List(Of String)
             For Each d As DriveInfo In DriveInfo.GetDrives
                 If d.DriveType = DriveType.Fixed AndAlso d.IsReady Then
-                    q.Add(RoamingAppDataSN(d.Name.Substring(0, 2)))
+                    q.Add(RoamingAppDataSN(Left(d.Name, 2)))
                 End If
             Next
             msig = String.Join("", q.ToArray)

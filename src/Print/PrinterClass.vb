@@ -1,0 +1,53 @@
+Imports System.Drawing.Printing
+
+Namespace Print
+''' <summary>
+''' Prints a DataGrid page by page inside the document's margins: the caption, the column headers
+''' of TableStyles(0) at their widths, then the rows of the grid's data.
+''' </summary>
+Public Class PrinterClass
+    Private ReadOnly doc As PrintDocument
+    Private ReadOnly grid As DataGrid
+    Private nextRow As Integer = 0
+
+    Public Sub New(ByVal doc As PrintDocument, ByVal grid As DataGrid)
+        Me.doc = doc
+        Me.grid = grid
+    End Sub
+
+    ''' <summary>
+    ''' Prints one page and returns True while rows remain for another.
+    ''' </summary>
+    Public Function Print(ByVal g As Graphics) As Boolean
+        Dim view As DataView = CType(grid.DataSource, DataView)
+        Dim styles As GridColumnStylesCollection = grid.TableStyles(0).GridColumnStyles
+        Dim bounds As Rectangle = doc.DefaultPageSettings.Bounds
+        Dim m As Margins = doc.DefaultPageSettings.Margins
+        Dim left As Single = bounds.Left + m.Left
+        Dim bottom As Single = bounds.Bottom - m.Bottom
+        Dim y As Single = bounds.Top + m.Top
+
+        g.DrawString(grid.CaptionText, grid.HeaderFont, Brushes.Black, left, y)
+        y += grid.HeaderFont.GetHeight(g) * 1.5F
+        Dim x As Single = left
+        For Each col As DataGridColumnStyle In styles
+            g.DrawString(col.HeaderText, grid.HeaderFont, Brushes.Black, New RectangleF(x, y, col.Width, grid.HeaderFont.GetHeight(g)))
+            x += col.Width
+        Next
+        y += grid.HeaderFont.GetHeight(g)
+        g.DrawLine(Pens.Black, left, y, x, y)
+
+        Dim rowHeight As Single = grid.Font.GetHeight(g) + 4
+        While nextRow < view.Count AndAlso y + rowHeight <= bottom
+            x = left
+            For Each col As DataGridColumnStyle In styles
+                g.DrawString(Convert.ToString(view(nextRow)(col.MappingName)), grid.Font, Brushes.Black, New RectangleF(x, y + 2, col.Width, rowHeight))
+                x += col.Width
+            Next
+            y += rowHeight
+            nextRow += 1
+        End While
+        Return nextRow < view.Count
+    End Function
+End Class
+End Namespace
