@@ -234,9 +234,8 @@ Module Module_Base
         sqlda = New OleDbDataAdapter("Select * from klient ", con)
         sqlda.Fill(tabeleklienti)
 
-        ' index must point at the same row in this unfiltered query as in the grid the user picked
-        ' from.
-        Dim fshi As Integer = index
+        ' The chosen member's row is found by its ID, whatever row it had in the grid.
+        Dim fshi As Integer = tabeleklienti.Rows.IndexOf(tabeleklienti.Select("ID = " & id)(0))
         tabeleklienti.Rows(fshi).BeginEdit()
         tabeleklienti.Rows(fshi).Delete()
         tabeleklienti.Rows(fshi).EndEdit()

@@ -12,6 +12,9 @@ Public Class Start1
         If Not IO.Directory.Exists(RoamingAppData & "\FolderData") Then unzip()
         Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(gjuha)
         Language()
+        ' Mono lays out an auto-sized, maximized MDI child again and again, for minutes; Windows
+        ' ignores AutoSize for a maximized child, so it is turned off as each child is added.
+        AddHandler MainWindow.Controls.OfType(Of MdiClient)().First().ControlAdded, Sub(s, a) a.Control.AutoSize = False
         Dim answer As Dictionary(Of String, String) = checkLicense()
         If CBool(answer("valid")) Then
             MainWindow.Show()

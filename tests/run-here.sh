@@ -1,0 +1,1 @@
+cd /work/main/tests/Fitness.Tests && dotnet build -nologo -v q 2>&1 | grep -E " error |rror\(s\)" | sort -u | head; cd bin/Debug/net48 && rm -rf /tmp/h2 && mkdir -p /tmp/h2 && HOME=/tmp/h2 DISPLAY=:99 MONO_IOMAP=all timeout ${T:-600} mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe Fitness.Tests.dll -noshadow "$@" 2>&1 | tail -40
