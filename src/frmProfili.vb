@@ -284,12 +284,12 @@ Public Class frmProfili
                         ' this file instead of making another row and file.
                         foto = foto1.ToString
                         Try
-                            picRuaj.Image.Save(RoamingAppData & "\FolderData\Fotot\" & foto, System.Drawing.Imaging.ImageFormat.Jpeg)
+                            picRuaj.Image.Save((RoamingAppData & "\FolderData\Fotot\" & foto).Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
                         Catch ex As Exception
                         End Try
                     Else
                         Try
-                            picRuaj.Image.Save(RoamingAppData & "\FolderData\Fotot\" & foto, System.Drawing.Imaging.ImageFormat.Jpeg)
+                            picRuaj.Image.Save((RoamingAppData & "\FolderData\Fotot\" & foto).Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
                         Catch ex As Exception
                         End Try
                     End If

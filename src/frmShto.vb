@@ -210,7 +210,7 @@ Public Class frmShto
                 If btnFotografo.Text = "FOTOGRAFO" Or btnFotografo.Text = "CAPTURE" Then
 
                 Else
-                    picRuaj.Image.Save(RoamingAppData & "\FolderData\Fotot\" & oraFormatMsSQL & ".jpg", Imaging.ImageFormat.Jpeg)
+                    picRuaj.Image.Save((RoamingAppData & "\FolderData\Fotot\" & oraFormatMsSQL & ".jpg").Replace("\", IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Jpeg)
                 End If
 
             Catch ex As Exception

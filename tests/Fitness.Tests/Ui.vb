@@ -14,6 +14,7 @@ Public Module Ui
     Public ReadOnly Data As String = RoamingAppData & "\FolderData\"
     Private pump As Form
     Private ReadOnly ready As New ManualResetEvent(False)
+    Private ReadOnly work As New Concurrent.ConcurrentQueue(Of Action)
 
     ''' <summary>The program's default form instances, on the thread that Run uses.</summary>
     Friend ReadOnly Property Forms As Fitness.My.MyProject.MyForms
@@ -31,24 +32,38 @@ Public Module Ui
             ready.WaitOne()
         End If
         Dim failure As Exception = Nothing
-        pump.Invoke(Sub()
-                        Try
-                            action()
-                            Application.DoEvents()
-                        Catch ex As Exception
-                            failure = ex
-                        End Try
-                    End Sub)
+        Dim done As New ManualResetEvent(False)
+        work.Enqueue(Sub()
+                         Try
+                             action()
+                             Application.DoEvents()
+                         Catch ex As Exception
+                             failure = ex
+                         End Try
+                         done.Set()
+                     End Sub)
+        done.WaitOne()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
+    ''' <summary>
+    ''' The work is taken from a queue by a timer of the UI thread, not by Control.Invoke, which
+    ''' would run it in the calling thread's context, where the default form instances differ.
+    ''' </summary>
     Private Sub Loop_()
-        pump = New Form With {.ShowInTaskbar = False}
+        pump = New Form With {.ShowInTaskbar = False, .Opacity = 0}
+        Dim worker As New Windows.Forms.Timer With {.Interval = 10}
+        AddHandler worker.Tick, Sub()
+                                    Dim next_ As Action = Nothing
+                                    While work.TryDequeue(next_)
+                                        next_()
+                                    End While
+                                End Sub
+        worker.Start()
         Dim answer As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler answer.Tick, AddressOf Answer_
         answer.Start()
         AddHandler pump.Load, Sub() ready.Set()
-        pump.Opacity = 0
         Application.Run(pump)
     End Sub
 
@@ -59,14 +74,13 @@ Public Module Ui
                 f.Close()
             ElseIf TypeOf f Is PrintPreviewDialog Then
                 f.Close()
-            ElseIf f.GetType().Name.Contains("FileDialog") Then
-                Dim name As ComboBox = All(f).OfType(Of ComboBox)().First(Function(c) c.Name.Contains("ileName") OrElse c.Parent Is f)
+            ElseIf f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" Then
                 If FileAnswer Is Nothing Then
                     f.Close()
                 Else
-                    name.Text = FileAnswer
+                    All(f).OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileAnswer
                     FileAnswer = Nothing
-                    All(f).OfType(Of Button)().First(Function(b) b.Text.Contains("Save") OrElse b.Text.Contains("Open")).PerformClick()
+                    All(f).OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
                 End If
             End If
         Next
@@ -76,11 +90,11 @@ Public Module Ui
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(All(x)))
     End Function
 
-    ''' <summary>A fresh data folder, as the first run unpacks it, and only MainWindow open.</summary>
+    ''' <summary>A fresh data folder, as the first run unpacks it, and MainWindow open past the licence window.</summary>
     Public Sub Fresh()
         Run(Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If f IsNot pump AndAlso f IsNot Forms.MainWindow AndAlso Not TypeOf f Is License Then f.Close()
+                    If f IsNot pump AndAlso Not TypeOf f Is Fitness.MainWindow AndAlso Not TypeOf f Is License AndAlso Not TypeOf f Is Start1 Then f.Close()
                 Next
                 If IO.Directory.Exists(RoamingAppData) Then IO.Directory.Delete(RoamingAppData, True)
                 Using zip As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Fitness.MainWindow).Assembly.Location), "FolderData.zip"))
@@ -88,9 +102,38 @@ Public Module Ui
                 End Using
                 Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("en-US")
                 Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-                Forms.Start1.Show()
                 Language()
+                If Not Forms.MainWindow.Visible Then
+                    Forms.Start1.Show()
+                    Forms.License.btnSkip.PerformClick()
+                End If
                 Notices.Clear()
+            End Sub)
+    End Sub
+
+    ''' <summary>Raises a control's event as the user's mouse does, e.g. Raise(pic, "OnClick", EventArgs.Empty).</summary>
+    Public Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    Public Sub DoubleClickRow(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(1)
+        Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, row))
+    End Sub
+
+    ''' <summary>Adds a member through the add form, as a user types one in.</summary>
+    Public Sub AddMember(ByVal name As String, ByVal surname As String, ByVal registered As Date, ByVal months As Integer, ByVal days As Integer, Optional ByVal capture As Boolean = False)
+        Run(Sub()
+                Forms.MainWindow.ShtoToolStripMenuItem.PerformClick()
+                With Forms.frmShto
+                    .txtEmer.Text = name
+                    .txtMbiemer.Text = surname
+                    .dtpRegjistrim.Value = registered
+                    .cmbMuaj.SelectedItem = months.ToString()
+                    .cmbDite.SelectedItem = days.ToString()
+                    If capture Then .btnFotografo.PerformClick()
+                    .btnShtoKlient.PerformClick()
+                End With
             End Sub)
     End Sub
 
