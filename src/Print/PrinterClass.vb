@@ -21,11 +21,11 @@ Public Class PrinterClass
     Public Function Print(ByVal g As Graphics) As Boolean
         Dim view As DataView = CType(grid.DataSource, DataView)
         Dim styles As GridColumnStylesCollection = grid.TableStyles(0).GridColumnStyles
-        Dim bounds As Rectangle = doc.DefaultPageSettings.Bounds
-        Dim m As Margins = doc.DefaultPageSettings.Margins
-        Dim left As Single = bounds.Left + m.Left
-        Dim bottom As Single = bounds.Bottom - m.Bottom
-        Dim y As Single = bounds.Top + m.Top
+        Dim page As PageSettings = doc.DefaultPageSettings
+        Dim m As Margins = page.Margins
+        Dim left As Single = m.Left
+        Dim bottom As Single = If(page.Landscape, page.PaperSize.Width, page.PaperSize.Height) - m.Bottom
+        Dim y As Single = m.Top
 
         g.DrawString(grid.CaptionText, grid.HeaderFont, Brushes.Black, left, y)
         y += grid.HeaderFont.GetHeight(g) * 1.5F

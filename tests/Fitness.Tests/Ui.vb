@@ -73,6 +73,7 @@ Public Module Ui
                 Notices.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.Close()
             ElseIf TypeOf f Is PrintPreviewDialog Then
+                CType(f, PrintPreviewDialog).PrintPreviewControl.Refresh()
                 f.Close()
             ElseIf f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" Then
                 If FileAnswer Is Nothing Then
@@ -135,6 +136,16 @@ Public Module Ui
                     .btnShtoKlient.PerformClick()
                 End With
             End Sub)
+    End Sub
+
+    ''' <summary>Runs a statement straight on the SQLite file, to lay out data for a test.</summary>
+    Public Sub Exec(ByVal sql As String)
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & (Data & "db1.mdb").Replace("\", "/"))
+            c.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
     End Sub
 
     ''' <summary>Rows that a query gives, read straight from the SQLite file.</summary>

@@ -1,0 +1,102 @@
+Imports System.Drawing.Printing
+
+Public Class DataTests
+    Public Sub New()
+        Fresh()
+    End Sub
+
+    <Fact>
+    Public Sub ChangingTheLogoKeepsTheNameAndPictureForTheHomePage()
+        Dim picture As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+        Using red As New Bitmap(8, 8)
+            Graphics.FromImage(red).Clear(Color.Red)
+            red.Save(picture, Imaging.ImageFormat.Png)
+        End Using
+        Run(Sub()
+                Forms.MainWindow.NdryshoLogonToolStripMenuItem.PerformClick()
+                With Forms.frmNryshoLogon
+                    Assert.Equal("FITNESS CENTER", .txtLogo.Text)
+                    .Button2.PerformClick()
+                    .btnNdryshoEmrin.PerformClick()
+                    .txtLogo.Text = "MY GYM"
+                    .btnRuaj.PerformClick()
+                    Assert.True(.lblURuajtMeSukses.Visible)
+                End With
+            End Sub)
+        Assert.Equal("6", INI_File.GetString("NrFoto", "nr", ""))
+        Assert.Equal(Data & "Logo\6.JPG", INI_File.GetString("Foto", "Vendodhja", ""))
+        FileAnswer = picture
+        Run(Sub()
+                Forms.frmNryshoLogon.btnNryshoFoton.PerformClick()
+                Forms.frmNryshoLogon.btnRuaj.PerformClick()
+                Forms.MainWindow.FaqjaKryesoreToolStripMenuItem.PerformClick()
+                Assert.Equal("MY GYM", Forms.frmMbarimAbonimi.lblLogo.Text)
+                Dim logo As Bitmap = Forms.frmMbarimAbonimi.flpanel.Controls.OfType(Of PictureBox)().Single().Image
+                Assert.Equal(Color.Red.ToArgb(), logo.GetPixel(4, 4).ToArgb())
+            End Sub)
+        Assert.Equal(picture, INI_File.GetString("Foto", "Vendodhja", ""))
+    End Sub
+
+    <Fact>
+    Public Sub PrintAndPreviewPageTheMemberList()
+        For i As Integer = 1 To 80
+            Exec("INSERT INTO klient (Emer, Mbiemer, Data_e_Regjistrimit, Paguar_deri, Foto) VALUES ('Name" & i & "', 'Surname', '2026-01-01 00:00:00', '2027-01-01 00:00:00', '1.jpg')")
+        Next
+        Dim output As String = Environment.GetEnvironmentVariable("PDF_OUT")
+        Dim before As Integer = If(Directory.Exists(output), Directory.GetFiles(output).Length, 0)
+        Dim pages As Integer = 0
+        Run(Sub()
+                Forms.MainWindow.PrintoToolStripMenuItem.PerformClick()
+                Assert.Equal(80, CType(Forms.frmPrinto.dataGrid.DataSource, DataView).Count)
+                AddHandler Forms.frmPrinto.PrintDocument1.PrintPage, Sub() pages += 1
+                Forms.frmPrinto.btnPrinto.PerformClick()
+                Assert.True(pages >= 2)
+                pages = 0
+                Forms.frmPrinto.btnShiko.PerformClick()
+                Assert.True(pages >= 2)
+            End Sub)
+        Dim waited As Integer = 0
+        While (Not Directory.Exists(output) OrElse Directory.GetFiles(output).Length = before) AndAlso waited < 30000
+            Threading.Thread.Sleep(500)
+            waited += 500
+        End While
+        Assert.Equal(before + 1, Directory.GetFiles(output).Length)
+    End Sub
+
+    <Fact>
+    Public Sub ExportThenImportBringsTheDataBackAndABadZipChangesNothing()
+        AddMember("Ana", "Berisha", Date.Today, 1, 0, capture:=True)
+        Dim backup As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".zip")
+        FileAnswer = backup
+        Run(Sub() Forms.MainWindow.EksportoTeDhenatToolStripMenuItem.PerformClick())
+        Using zip As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(backup)
+            Assert.Contains("db1.mdb", zip.EntryFileNames)
+            Assert.Contains("Fotot/klient.jpg", zip.EntryFileNames)
+            Assert.Equal(4, zip.EntryFileNames.Count)
+        End Using
+
+        AddMember("Ben", "Krasniqi", Date.Today, 1, 0)
+        FileAnswer = backup
+        Run(Sub()
+                Forms.MainWindow.ImportoTeDhenatSiToolStripMenuItem.PerformClick()
+                Forms.dboxImport.btnPO.PerformClick()
+            End Sub)
+        Assert.Equal(import, Notices.Last())
+        Assert.Equal({"Ana"}, Rows("SELECT Emer FROM klient").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
+        Assert.Equal(3, Directory.GetFiles(Data & "Fotot").Length)
+
+        Dim wrong As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".zip")
+        Using zip As New Ionic.Zip.ZipFile()
+            zip.AddEntry("notes.txt", "no database here")
+            zip.Save(wrong)
+        End Using
+        FileAnswer = wrong
+        Run(Sub()
+                Forms.MainWindow.ImportoTeDhenatSiToolStripMenuItem.PerformClick()
+                Forms.dboxImport.btnPO.PerformClick()
+                Assert.True(Forms.frmMbarimAbonimi.Visible)
+            End Sub)
+        Assert.Equal(importError, Notices.Last())
+        Assert.Equal(1, Rows("SELECT * FROM klient").Rows.Count)
+    End Sub
+End Class
