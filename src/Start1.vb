@@ -12,8 +12,10 @@ Public Class Start1
         If Not IO.Directory.Exists(RoamingAppData & "\FolderData") Then unzip()
         Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(gjuha)
         Language()
-        ' Mono lays out an auto-sized, maximized MDI child again and again, for minutes; Windows
-        ' ignores AutoSize for a maximized child, so it is turned off as each child is added.
+        ' Under Mono an auto-sized MDI container leaves its client area 1x1, and an auto-sized,
+        ' maximized MDI child is laid out again and again for minutes. These forms are all maximized,
+        ' where AutoSize has nothing to size, so it is turned off for MainWindow and each child.
+        MainWindow.AutoSize = False
         AddHandler MainWindow.Controls.OfType(Of MdiClient)().First().ControlAdded, Sub(s, a) a.Control.AutoSize = False
         Dim answer As Dictionary(Of String, String) = checkLicense()
         If CBool(answer("valid")) Then

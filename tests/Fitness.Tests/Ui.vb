@@ -11,6 +11,8 @@ Imports System.Threading
 Public Module Ui
     Public ReadOnly Notices As New List(Of String)
     Public FileAnswer As String
+    ''' <summary>Exceptions that a handler let out, which the program would show in a dialog.</summary>
+    Public ReadOnly Errors As New List(Of Exception)
     Public ReadOnly Data As String = RoamingAppData & "\FolderData\"
     Private pump As Form
     Private ReadOnly ready As New ManualResetEvent(False)
@@ -43,6 +45,8 @@ Public Module Ui
                          done.Set()
                      End Sub)
         done.WaitOne()
+        If failure Is Nothing AndAlso Errors.Count > 0 Then failure = Errors(0)
+        Errors.Clear()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
