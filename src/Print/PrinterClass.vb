@@ -27,21 +27,22 @@ Public Class PrinterClass
         Dim bottom As Single = If(page.Landscape, page.PaperSize.Width, page.PaperSize.Height) - m.Bottom
         Dim y As Single = m.Top
 
+        Dim headerHeight As Single = g.MeasureString("X", grid.HeaderFont).Height
+        Dim rowHeight As Single = g.MeasureString("X", grid.Font).Height + 4
         g.DrawString(grid.CaptionText, grid.HeaderFont, Brushes.Black, left, y)
-        y += grid.HeaderFont.GetHeight(g) * 1.5F
+        y += headerHeight * 1.5F
         Dim x As Single = left
         For Each col As DataGridColumnStyle In styles
-            g.DrawString(col.HeaderText, grid.HeaderFont, Brushes.Black, New RectangleF(x, y, col.Width, grid.HeaderFont.GetHeight(g)))
+            g.DrawString(col.HeaderText, grid.HeaderFont, Brushes.Black, x, y)
             x += col.Width
         Next
-        y += grid.HeaderFont.GetHeight(g)
+        y += headerHeight
         g.DrawLine(Pens.Black, left, y, x, y)
 
-        Dim rowHeight As Single = grid.Font.GetHeight(g) + 4
         While nextRow < view.Count AndAlso y + rowHeight <= bottom
             x = left
             For Each col As DataGridColumnStyle In styles
-                g.DrawString(Convert.ToString(view(nextRow)(col.MappingName)), grid.Font, Brushes.Black, New RectangleF(x, y + 2, col.Width, rowHeight))
+                g.DrawString(Convert.ToString(view(nextRow)(col.MappingName)), grid.Font, Brushes.Black, x, y + 2)
                 x += col.Width
             Next
             y += rowHeight

@@ -108,6 +108,9 @@ Public Class frmPrinto
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrinto.Click
         ' The printer helper is rebuilt from the grid before every print or preview.
         PrintC = New PrinterClass(PrintDocument1, dataGrid)
+        ' Mono's preview leaves its own controller on the document, so printing after a preview
+        ' would print nothing; the printer's controller is set back each time.
+        PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController())
         PrintDocument1.Print()
     End Sub
 

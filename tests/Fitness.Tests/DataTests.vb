@@ -49,10 +49,10 @@ Public Class DataTests
                 Forms.MainWindow.PrintoToolStripMenuItem.PerformClick()
                 Assert.Equal(80, CType(Forms.frmPrinto.dataGrid.DataSource, DataView).Count)
                 AddHandler Forms.frmPrinto.PrintDocument1.PrintPage, Sub() pages += 1
-                Forms.frmPrinto.btnPrinto.PerformClick()
+                Forms.frmPrinto.btnShiko.PerformClick()
                 Assert.True(pages >= 2)
                 pages = 0
-                Forms.frmPrinto.btnShiko.PerformClick()
+                Forms.frmPrinto.btnPrinto.PerformClick()
                 Assert.True(pages >= 2)
             End Sub)
         Dim waited As Integer = 0
