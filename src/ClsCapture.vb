@@ -5,8 +5,6 @@ Public Class ClsCapture
     Private Shared grip As Point
 
     Public Shared Sub CaptureMe(ByVal c As Control)
-        RemoveHandler c.MouseDown, AddressOf Press
-        RemoveHandler c.MouseMove, AddressOf Drag
         AddHandler c.MouseDown, AddressOf Press
         AddHandler c.MouseMove, AddressOf Drag
     End Sub

@@ -13,20 +13,10 @@ Public Class IniFile
     ''' Gives the key's value, or the default when the file, the section or the key is missing.
     ''' </summary>
     Public Function GetString(ByVal section As String, ByVal key As String, ByVal defaultValue As String) As String
-        If Not IO.File.Exists(path) Then Return defaultValue
-        Dim current As String = Nothing
-        For Each line As String In IO.File.ReadAllLines(path)
-            Dim t As String = line.Trim()
-            If t.StartsWith("[") AndAlso t.EndsWith("]") Then
-                current = t.Substring(1, t.Length - 2).Trim()
-            ElseIf current IsNot Nothing AndAlso String.Equals(current, section, StringComparison.OrdinalIgnoreCase) Then
-                Dim eq As Integer = t.IndexOf("="c)
-                If eq > 0 AndAlso String.Equals(t.Substring(0, eq).Trim(), key, StringComparison.OrdinalIgnoreCase) Then
-                    Return t.Substring(eq + 1).Trim()
-                End If
-            End If
-        Next
-        Return defaultValue
+        Dim lines As List(Of String) = Read()
+        Dim at As Integer = Find(lines, section, key, Nothing)
+        If at < 0 Then Return defaultValue
+        Return lines(at).Substring(lines(at).IndexOf("="c) + 1).Trim()
     End Function
 
     ''' <summary>
@@ -34,27 +24,12 @@ Public Class IniFile
     ''' keeps every other line of the file.
     ''' </summary>
     Public Sub WriteString(ByVal section As String, ByVal key As String, ByVal value As String)
-        Dim lines As New List(Of String)
-        If IO.File.Exists(path) Then lines.AddRange(IO.File.ReadAllLines(path))
-        Dim current As String = Nothing
-        Dim sectionEnd As Integer = -1
-        For i As Integer = 0 To lines.Count - 1
-            Dim t As String = lines(i).Trim()
-            If t.StartsWith("[") AndAlso t.EndsWith("]") Then
-                current = t.Substring(1, t.Length - 2).Trim()
-            ElseIf current IsNot Nothing AndAlso String.Equals(current, section, StringComparison.OrdinalIgnoreCase) Then
-                Dim eq As Integer = t.IndexOf("="c)
-                If eq > 0 AndAlso String.Equals(t.Substring(0, eq).Trim(), key, StringComparison.OrdinalIgnoreCase) Then
-                    lines(i) = key & "=" & value
-                    IO.File.WriteAllLines(path, lines)
-                    Return
-                End If
-            End If
-            If current IsNot Nothing AndAlso String.Equals(current, section, StringComparison.OrdinalIgnoreCase) AndAlso t <> "" Then
-                sectionEnd = i
-            End If
-        Next
-        If sectionEnd >= 0 Then
+        Dim lines As List(Of String) = Read()
+        Dim sectionEnd As Integer
+        Dim at As Integer = Find(lines, section, key, sectionEnd)
+        If at >= 0 Then
+            lines(at) = key & "=" & value
+        ElseIf sectionEnd >= 0 Then
             lines.Insert(sectionEnd + 1, key & "=" & value)
         Else
             lines.Add("[" & section & "]")
@@ -63,4 +38,28 @@ Public Class IniFile
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(path))
         IO.File.WriteAllLines(path, lines)
     End Sub
+
+    Private Function Read() As List(Of String)
+        If Not IO.File.Exists(path) Then Return New List(Of String)
+        Return New List(Of String)(IO.File.ReadAllLines(path))
+    End Function
+
+    ''' <summary>
+    ''' The index of the key's line in the section, or -1; sectionEnd is the section's last
+    ''' non-empty line, or -1 where there is no such section.
+    ''' </summary>
+    Private Function Find(ByVal lines As List(Of String), ByVal section As String, ByVal key As String, ByRef sectionEnd As Integer) As Integer
+        Dim inSection As Boolean = False
+        sectionEnd = -1
+        For i As Integer = 0 To lines.Count - 1
+            Dim t As String = lines(i).Trim()
+            If t.StartsWith("[") AndAlso t.EndsWith("]") Then
+                inSection = String.Equals(t.Substring(1, t.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase)
+            ElseIf inSection AndAlso t.IndexOf("="c) > 0 AndAlso String.Equals(t.Substring(0, t.IndexOf("="c)).Trim(), key, StringComparison.OrdinalIgnoreCase) Then
+                Return i
+            End If
+            If inSection AndAlso t <> "" Then sectionEnd = i
+        Next
+        Return -1
+    End Function
 End Class

@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 Public Class DataTests
     Public Sub New()
         Fresh()

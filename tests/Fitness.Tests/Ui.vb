@@ -14,6 +14,7 @@ Public Module Ui
     ''' <summary>Exceptions that a handler let out, which the program would show in a dialog.</summary>
     Public ReadOnly Errors As New List(Of Exception)
     Public ReadOnly Data As String = RoamingAppData & "\FolderData\"
+    Private ReadOnly Database As String = "Data Source=" & (Data & "db1.mdb").Replace("\", "/")
     Private pump As Form
     Private ReadOnly ready As New ManualResetEvent(False)
     Private ReadOnly work As New Concurrent.ConcurrentQueue(Of Action)
@@ -102,9 +103,7 @@ Public Module Ui
                     If f IsNot pump AndAlso Not TypeOf f Is Fitness.MainWindow AndAlso Not TypeOf f Is License AndAlso Not TypeOf f Is Start1 Then f.Close()
                 Next
                 If IO.Directory.Exists(RoamingAppData) Then IO.Directory.Delete(RoamingAppData, True)
-                Using zip As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Fitness.MainWindow).Assembly.Location), "FolderData.zip"))
-                    zip.ExtractAll(RoamingAppData)
-                End Using
+                unzip()
                 Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("en-US")
                 Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
                 Language()
@@ -144,7 +143,7 @@ Public Module Ui
 
     ''' <summary>Runs a statement straight on the SQLite file, to lay out data for a test.</summary>
     Public Sub Exec(ByVal sql As String)
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & (Data & "db1.mdb").Replace("\", "/"))
+        Using c As New Mono.Data.Sqlite.SqliteConnection(Database)
             c.Open()
             Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
                 cmd.ExecuteNonQuery()
@@ -155,7 +154,7 @@ Public Module Ui
     ''' <summary>Rows that a query gives, read straight from the SQLite file.</summary>
     Public Function Rows(ByVal sql As String) As DataTable
         Dim t As New DataTable
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & (Data & "db1.mdb").Replace("\", "/"))
+        Using c As New Mono.Data.Sqlite.SqliteConnection(Database)
             Using da As New Mono.Data.Sqlite.SqliteDataAdapter(sql, c)
                 da.Fill(t)
             End Using
