@@ -24,7 +24,13 @@ Public Class License
     Private Sub buyNowBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuyNow.Click
         Dim license_code As String = LicenseCode("encode", system_fingerprint_id)
         Dim url As String = "http://www.shop.example/buy.php?f=" & Uri.EscapeDataString(license_code) & "&hl=en"
-        Process.Start(url)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            ' Mono on Linux starts no program for a URL given to Process.Start; xdg-open hands it
+            ' to the desktop's browser.
+            Process.Start("xdg-open", url)
+        Else
+            Process.Start(url)
+        End If
 
     End Sub
 

@@ -158,9 +158,15 @@ Public Class MainWindow
     End Sub
 
     ''' <summary>
-    ''' Application.Exit closes every open form, so closing this window ends the program.
+    ''' Application.Exit closes every open form, so closing this window ends the program. Mono's
+    ''' Application.Exit raises this event again, with CloseReason ApplicationExitCall, and would
+    ''' recurse until the stack overflows, so that call does not call it again. Any other closing
+    ''' is cancelled and left to Application.Exit: Mono, past this handler, went on to close the
+    ''' MDI children that Application.Exit had disposed, and failed.
     ''' </summary>
     Private Sub MainWindow_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Return
+        e.Cancel = True
         Application.Exit()
     End Sub
 

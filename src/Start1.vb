@@ -6,9 +6,20 @@
 Public Class Start1
     Inherits Form
 
+    ''' <summary>
+    ''' Start1 never puts its window on screen: its Load runs once, when the program first shows it.
+    ''' Under Mono, Opacity 0 and ShowInTaskbar set in Load made a new window and left the first one
+    ''' mapped, black under a window manager, and a Hide in Shown came after the window was mapped.
+    ''' </summary>
+    Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
+        If value AndAlso Not IsHandleCreated Then
+            CreateHandle()
+            OnLoad(EventArgs.Empty)
+        End If
+        MyBase.SetVisibleCore(False)
+    End Sub
+
     Private Sub Start1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        ShowInTaskbar = False
-        Opacity = 0
         If Not IO.Directory.Exists(RoamingAppData & "\FolderData") Then unzip()
         Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(gjuha)
         Language()
@@ -25,9 +36,5 @@ Public Class Start1
             If CInt(answer("trial")) >= 0 Then License.lblDiteTeMbetura.Text = answer("trial")
             License.Show()
         End If
-    End Sub
-
-    Private Sub Start1_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
-        Hide()
     End Sub
 End Class

@@ -48,12 +48,13 @@ Public Class dboxImport
                     End If
 
                     ' Runs on both outcomes; the form is closed and shown again, sized to the main
-                    ' window.
+                    ' window. Its MDI parent is set before Show: Mono makes a shown form's window
+                    ' anew when it gets an MDI parent, runs its Load again and leaves it restored.
                     My.Forms.frmMbarimAbonimi.Close()
+                    My.Forms.frmMbarimAbonimi.MdiParent = My.Forms.MainWindow
                     My.Forms.frmMbarimAbonimi.Width = My.Forms.MainWindow.Width
                     My.Forms.frmMbarimAbonimi.Height = My.Forms.MainWindow.Height
                     My.Forms.frmMbarimAbonimi.Show()
-                    My.Forms.frmMbarimAbonimi.MdiParent = My.Forms.MainWindow
 
                 End Using
 

@@ -39,7 +39,9 @@ Public Class frmFshijProfil
         dtpRegjistrim.Enabled = False
     End Sub
     Private Sub btnFshij_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFshijKlient.Click
-        dboxFshijKlient.Show()
+        ' Owned by the profile, the confirmation opens in front of it; under a window manager Mono
+        ' otherwise stacked the profile, a tool window, above it.
+        dboxFshijKlient.Show(Me)
     End Sub
 
     Private Sub btnAnullo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnullo.Click

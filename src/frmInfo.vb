@@ -27,6 +27,12 @@ Public Class frmInfo
 
 
     Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        System.Diagnostics.Process.Start("http://www.vendor.example/")
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            ' Mono on Linux starts no program for a URL given to Process.Start; xdg-open hands it
+            ' to the desktop's browser.
+            System.Diagnostics.Process.Start("xdg-open", "http://www.vendor.example/")
+        Else
+            System.Diagnostics.Process.Start("http://www.vendor.example/")
+        End If
     End Sub
 End Class

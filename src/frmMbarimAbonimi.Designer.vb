@@ -48,6 +48,9 @@ Partial Class frmMbarimAbonimi
         Me.lblLogo.Size = New System.Drawing.Size(426, 55)
         Me.lblLogo.TabIndex = 3
         Me.lblLogo.Text = "FITNESS CENTER"
+        ' Mono sizes an auto-sized label with a border too short for its text unless the label renders
+        ' text the compatible way, and then draws none of the text.
+        Me.lblLogo.UseCompatibleTextRendering = True
         Me.lblLogo.Visible = False
         '
         'frmMbarimAbonimi

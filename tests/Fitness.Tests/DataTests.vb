@@ -38,10 +38,11 @@ Public Class DataTests
     <Fact>
     Public Sub PrintAndPreviewPageTheMemberList()
         For i As Integer = 1 To 80
-            Exec("INSERT INTO klient (Emer, Mbiemer, Data_e_Regjistrimit, Paguar_deri, Foto) VALUES ('Name" & i & "', 'Surname', '2026-01-01 00:00:00', '2027-01-01 00:00:00', '1.jpg')")
+            Exec("INSERT INTO klient (Emer, Mbiemer, Data_e_Regjistrimit, Paguar_deri, Foto) VALUES ('Name" & i & "', 'Surname', '2026-01-01 00:00:00', '" & New Date(2027, 12, 1).AddDays(i).ToString("yyyy-MM-dd HH:mm:ss") & "', '1.jpg')")
         Next
         Dim output As String = Environment.GetEnvironmentVariable("PDF_OUT")
-        Dim before As Integer = If(Directory.Exists(output), Directory.GetFiles(output).Length, 0)
+        Dim earlier As String() = If(Directory.Exists(output), Directory.GetFiles(output), {})
+        Dim before As Integer = earlier.Length
         Dim pages As Integer = 0
         Run(Sub()
                 Forms.MainWindow.PrintoToolStripMenuItem.PerformClick()
@@ -59,6 +60,23 @@ Public Class DataTests
             waited += 500
         End While
         Assert.Equal(before + 1, Directory.GetFiles(output).Length)
+        ' Every row once, with its last column whole, on the printed pages.
+        Dim pdf As String = Directory.GetFiles(output).Except(earlier).Single()
+        Dim text As String = ""
+        For tries As Integer = 1 To 20
+            Dim pdftotext As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            text = pdftotext.StandardOutput.ReadToEnd()
+            pdftotext.WaitForExit()
+            If pdftotext.ExitCode = 0 AndAlso text.Contains("Name80") Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Dim lines As String() = text.Split(ChrW(10))
+        For i As Integer = 1 To 80
+            Dim name As New Text.RegularExpressions.Regex("\bName" & i & "\b")
+            Dim rows As String() = lines.Where(Function(l) name.IsMatch(l)).ToArray()
+            Assert.Single(rows)
+            Assert.Contains(New Date(2027, 12, 1).AddDays(i).ToString(Globalization.CultureInfo.GetCultureInfo("en-US")), rows(0))
+        Next
     End Sub
 
     <Fact>
@@ -80,6 +98,13 @@ Public Class DataTests
                 Forms.dboxImport.btnPO.PerformClick()
             End Sub)
         Assert.Equal(import, Notices.Last())
+        Run(Sub()
+                With Forms.frmMbarimAbonimi
+                    Assert.Same(Forms.MainWindow, .MdiParent)
+                    Assert.Equal(FormWindowState.Maximized, .WindowState)
+                    Assert.Single(.flpanel.Controls.OfType(Of PictureBox)())
+                End With
+            End Sub)
         Assert.Equal({"Ana"}, Rows("SELECT Emer FROM klient").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
         Assert.Equal(3, Directory.GetFiles(Data & "Fotot").Length)
 

@@ -30,6 +30,19 @@ Public Class LanguageTests
     End Sub
 
     <Fact>
+    Public Sub TheInfoScreensLinkOpensTheVendorsSiteAndTheProgramStays()
+        Dim url As String = Browsed(Sub()
+                                        Forms.MainWindow.Info2ToolStripMenuItem.PerformClick()
+                                        Raise(Forms.frmInfo.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Forms.frmInfo.LinkLabel1.Links(0)))
+                                    End Sub)
+        Assert.Equal("http://www.vendor.example/", url)
+        Run(Sub()
+                Assert.True(Forms.MainWindow.Visible)
+                Assert.True(Forms.frmInfo.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EveryScreenOfTheMenuOpensWithItsTextsAndPictures()
         Run(Sub()
                 With Forms.MainWindow

@@ -55,6 +55,11 @@ Public Class MembersTests
                     Assert.Empty(.flpanel.Controls.OfType(Of GroupBox)())
                     Assert.True(.lblLogo.Visible)
                     Assert.Equal("FITNESS CENTER", .lblLogo.Text)
+                    Using drawn As New Bitmap(.lblLogo.Width, .lblLogo.Height)
+                        .lblLogo.DrawToBitmap(drawn, New Rectangle(Point.Empty, drawn.Size))
+                        Dim inked = From x In Enumerable.Range(0, drawn.Width) From y In Enumerable.Range(0, drawn.Height) Where drawn.GetPixel(x, y).ToArgb() = .lblLogo.ForeColor.ToArgb()
+                        Assert.True(inked.Count() > 100)
+                    End Using
                     Assert.Equal(klientetJaneTeAbonuar, .Text)
                     Assert.NotNull(.flpanel.Controls.OfType(Of PictureBox)().Single().Image)
                 End With
@@ -141,6 +146,8 @@ Public Class MemberChangesTests
                 DoubleClickRow(Forms.frmFshij.DataGridView1, 0)
                 Assert.True(Forms.frmFshijProfil.btnFshijKlient.Visible)
                 Forms.frmFshijProfil.btnFshijKlient.PerformClick()
+                ' Owned by the profile, the confirmation is kept in front of it.
+                Assert.Same(Forms.frmFshijProfil, Forms.dboxFshijKlient.Owner)
                 Forms.dboxFshijKlient.btnPo.PerformClick()
             End Sub)
         Assert.Equal({"Ana"}, Rows("SELECT Emer FROM klient").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())

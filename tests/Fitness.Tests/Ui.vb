@@ -56,6 +56,9 @@ Public Module Ui
     ''' would run it in the calling thread's context, where the default form instances differ.
     ''' </summary>
     Private Sub Loop_()
+        ' As the program's application framework does before its first window.
+        Application.EnableVisualStyles()
+        Application.SetCompatibleTextRenderingDefault(False)
         pump = New Form With {.ShowInTaskbar = False, .Opacity = 0}
         Dim worker As New Windows.Forms.Timer With {.Interval = 10}
         AddHandler worker.Tick, Sub()
@@ -140,6 +143,29 @@ Public Module Ui
                 End With
             End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Runs an action with a stand-in xdg-open first on PATH, and gives the address that it was
+    ''' handed, or Nothing where it was not run within ten seconds.
+    ''' </summary>
+    Public Function Browsed(ByVal action As Action) As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(folder & "/xdg-open", "#!/bin/sh" & vbLf & "echo ""$1"" > " & folder & "/url" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & folder & "/xdg-open").WaitForExit()
+        Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & searchPath)
+        Try
+            Run(action)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", searchPath)
+        End Try
+        For i As Integer = 1 To 100
+            If File.Exists(folder & "/url") AndAlso File.ReadAllText(folder & "/url").EndsWith(vbLf) Then Return File.ReadAllText(folder & "/url").TrimEnd()
+            Thread.Sleep(100)
+        Next
+        Return Nothing
+    End Function
 
     ''' <summary>Runs a statement straight on the SQLite file, to lay out data for a test.</summary>
     Public Sub Exec(ByVal sql As String)
