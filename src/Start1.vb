@@ -7,17 +7,26 @@ Public Class Start1
     Inherits Form
 
     ''' <summary>
-    ''' Start1 never puts its window on screen: its Load runs once, when the program first shows it.
-    ''' Under Mono, Opacity 0 and ShowInTaskbar set in Load made a new window and left the first one
-    ''' mapped, black under a window manager, and a Hide in Shown came after the window was mapped.
+    ''' Set before the window is made: under Mono, setting them in Load made the window anew, ran
+    ''' Load again and left the first window on screen.
     ''' </summary>
-    Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
-        If value AndAlso Not IsHandleCreated Then
-            CreateHandle()
-            OnLoad(EventArgs.Empty)
-        End If
-        MyBase.SetVisibleCore(False)
+    Public Sub New()
+        ShowInTaskbar = False
+        Opacity = 0
     End Sub
+
+    ''' <summary>
+    ''' Under Mono, Opacity 0 leaves an empty black window under a window manager until Hide, which
+    ''' may not take; there the window is made a child of Mono's hidden parent window, so that it is
+    ''' never on screen.
+    ''' </summary>
+    Protected Overrides ReadOnly Property CreateParams As CreateParams
+        Get
+            Dim params As CreateParams = MyBase.CreateParams
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then params.Style = params.Style Or &H40000000 ' WS_CHILD
+            Return params
+        End Get
+    End Property
 
     Private Sub Start1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         If Not IO.Directory.Exists(RoamingAppData & "\FolderData") Then unzip()
@@ -36,5 +45,9 @@ Public Class Start1
             If CInt(answer("trial")) >= 0 Then License.lblDiteTeMbetura.Text = answer("trial")
             License.Show()
         End If
+    End Sub
+
+    Private Sub Start1_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+        Hide()
     End Sub
 End Class

@@ -42,8 +42,8 @@ Public Class LicenceTests
         ' and message loop: Skip for now, then Ctrl+Q (Menu > Close), as a user does.
         Dim output As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
         Dim user As String = "mono Fitness.exe > " & output & " 2>&1 & p=$!; " &
-            "xdotool mousemove --window $(xdotool search --sync --name '^Skip for now$' | head -1) 5 5 click 1; " &
-            "xdotool windowfocus --sync $(xdotool search --sync --name '^Fitness Menaxher' | head -1) key ctrl+q; " &
+            "xdotool mousemove --window $(xdotool search --sync --onlyvisible --name '^Skip for now$' | head -1) 5 5 click 1; " &
+            "xdotool windowfocus --sync $(xdotool search --sync --onlyvisible --name '^Fitness Menaxher' | head -1) key ctrl+q; " &
             "wait $p"
         Dim info As New Diagnostics.ProcessStartInfo("timeout", "60 xvfb-run -a bash -c """ & user & """") With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
         info.EnvironmentVariables("HOME") = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
