@@ -23,10 +23,11 @@ Public Class PrinterClass
         Dim styles As GridColumnStylesCollection = grid.TableStyles(0).GridColumnStyles
         ' Mono's printer Graphics places text at points and draws fonts a third too large (their size
         ' at 96 pixels an inch, taken as points), while lines follow the page unit. In points scaled
-        ' by 0.75 a unit is 1/96 inch for both, as on the preview's page.
+        ' by 0.72 a unit is the printer's hundredth of an inch for both, and fonts come out at 96/100
+        ' of their size, as on the preview's page.
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not doc.PrintController.IsPreview Then
             g.PageUnit = GraphicsUnit.Point
-            g.ScaleTransform(0.75F, 0.75F)
+            g.ScaleTransform(0.72F, 0.72F)
         End If
         Dim page As PageSettings = doc.DefaultPageSettings
         Dim m As Margins = page.Margins
