@@ -68,8 +68,7 @@ Public Class MainWindow
     End Sub
     ''' <summary>
     ''' The archive keeps photos under a Fotot folder and db1.mdb at its root. Any failure before
-    ''' Save, such as a missing Fotot folder or db1.mdb, ends in the empty Catch, so no archive is
-    ''' written and no message is shown.
+    ''' Save, such as a missing Fotot folder or db1.mdb, is shown, and no archive is written.
     ''' </summary>
     Private Sub eksportoZip(ByVal dirToExport As String, ByVal savePath As String)
         Try
@@ -82,7 +81,8 @@ Public Class MainWindow
                 zip.AddFile(dirToExport & "db1.mdb", "")
                 zip.Save(savePath)
             End Using
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, kujdes)
         End Try
 
     End Sub

@@ -23,22 +23,31 @@ Public Class dboxImport
                     If zip.EntryFileNames.Contains("db1.mdb") = True Then
                         Dim path1 As String = RoamingAppData & "\FolderData\Fotot"
                         Dim path2 As String = RoamingAppData & "\FolderData\db1.mdb"
-
-                        'delete Fotot folder if exists
-                        If Directory.Exists(path1) Then
-                            ' Old photos go first, so photos missing from the backup do not remain
-                            ' beside the restored ones.
-                            Directory.Delete(path1, True)
-                        End If
+                        ' The backup is unpacked into a folder of its own first, so that one that
+                        ' fails to unpack leaves the current files as they are.
+                        Dim path3 As String = RoamingAppData & "\FolderData\Import\"
+                        If Directory.Exists(path3) Then Directory.Delete(path3, True)
+                        zip.ExtractAll(path3)
 
                         'delete db1.mdb file if exists
+                        ' The database goes first: one that is in use stops the import before any
+                        ' photo is lost.
                         If System.IO.File.Exists(path2) Then
                             System.IO.File.Delete(path2)
                         End If
 
-                        ' Entries extract relative to FolderData, so the backup must hold db1.mdb
-                        ' and Fotot at its root.
-                        zip.ExtractAll(RoamingAppData & "\FolderData\")
+                        'delete Fotot folder if exists
+                        If Directory.Exists(path1) Then
+                            ' Old photos go, so photos missing from the backup do not remain
+                            ' beside the restored ones.
+                            Directory.Delete(path1, True)
+                        End If
+
+                        ' The backup must hold db1.mdb and Fotot at its root; they take the place
+                        ' of the old ones.
+                        File.Move(path3 & "db1.mdb", path2)
+                        If Directory.Exists(path3 & "Fotot") Then Directory.Move(path3 & "Fotot", path1)
+                        Directory.Delete(path3, True)
                         MsgBox(import, MsgBoxStyle.Information, "")
 
                     Else
@@ -59,8 +68,8 @@ Public Class dboxImport
                 End Using
 
             End If
-        Catch
-
+        Catch ex As Exception
+            MsgBox(importError & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
 
     End Sub

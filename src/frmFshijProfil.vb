@@ -22,11 +22,11 @@ Public Class frmFshijProfil
                 lblkorniza.Visible = True
                 lblkorniza.Enabled = True
                 Using st As IO.Stream = System.IO.File.OpenRead(RoamingAppData & "\FolderData\Fotot\" & foto)
-                    picRuaj.Image = Image.FromStream(st)
+                    picRuaj.Image = New Bitmap(Image.FromStream(st))
                 End Using
             Else
                 Using st As IO.Stream = System.IO.File.OpenRead(RoamingAppData & "\FolderData\Fotot\klient" & ".jpg")
-                    picRuaj.Image = Image.FromStream(st)
+                    picRuaj.Image = New Bitmap(Image.FromStream(st))
                 End Using
             End If
             ' Skipped when the photo fails to load, so ngarko then keeps its previous value.

@@ -9,7 +9,7 @@ Public Class frmInfo
         Try
             Call Language()
             Using stream As IO.Stream = IO.File.OpenRead(RoamingAppData & "\FolderData\image\2.jpg")
-                picSfondi.Image = Image.FromStream(stream)
+                picSfondi.Image = New Bitmap(Image.FromStream(stream))
             End Using
 
             Dim x, y As Integer

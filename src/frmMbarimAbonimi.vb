@@ -65,7 +65,7 @@ Public Class frmMbarimAbonimi
                     ' The photo file name comes from the row's Foto column, resolved under the
                     ' roaming FolderData\Fotot folder.
                     Using FotoData = IO.File.OpenRead(RoamingAppData + "\FolderData\Fotot\" + dt.Rows(rowNumber).Item("Foto"))
-                        picFoto(rowNumber).Image = Image.FromStream(FotoData)
+                        picFoto(rowNumber).Image = New Bitmap(Image.FromStream(FotoData))
                     End Using
                 Catch ex As Exception
                     ' A photo that fails to load shows one message for that row, and its card is
@@ -172,12 +172,12 @@ Public Class frmMbarimAbonimi
                     ' An empty logo path means the bundled 5.JPG is used.
                     If (INI_File.GetString("Foto", "Vendodhja", "(none)") = "") Then
                         Using pikt = IO.File.OpenRead(RoamingAppData & "\FolderData\Logo\5.JPG")
-                            picLogo.Image = Image.FromStream(pikt)
+                            picLogo.Image = New Bitmap(Image.FromStream(pikt))
                         End Using
                     Else
 
                         Using FotoData = IO.File.OpenRead(INI_File.GetString("Foto", "Vendodhja", "(none)"))
-                            picLogo.Image = Image.FromStream(FotoData)
+                            picLogo.Image = New Bitmap(Image.FromStream(FotoData))
                         End Using
                     End If
                 Catch ex As Exception
@@ -185,7 +185,7 @@ Public Class frmMbarimAbonimi
                     ' the logo stays blank.
                     Try
                         Using pikt = IO.File.OpenRead(RoamingAppData & "\FolderData\Logo\5.JPG")
-                            picLogo.Image = Image.FromStream(pikt)
+                            picLogo.Image = New Bitmap(Image.FromStream(pikt))
                         End Using
                     Catch
                     End Try

@@ -20,7 +20,7 @@ Public Class frmNryshoLogon
             txtLogo.Text = INI_File.GetString("Emri", "Logo", "(none)")
 
             Using imgStream As Stream = File.OpenRead(RoamingAppData + "\FolderData\image\1.JPG")
-                pb.Image = Image.FromStream(imgStream)
+                pb.Image = New Bitmap(Image.FromStream(imgStream))
             End Using
 
             ' An empty saved path falls back to bundled logo 5 and returns before the saved path
@@ -28,18 +28,18 @@ Public Class frmNryshoLogon
             If INI_File.GetString("Foto", "Vendodhja", "(none)") = "" Then
 
                 Using imgStream As Stream = File.OpenRead(RoamingAppData + "\FolderData\Logo\5.JPG")
-                    pbLogo.Image = Image.FromStream(imgStream)
+                    pbLogo.Image = New Bitmap(Image.FromStream(imgStream))
                 End Using
                 Exit Sub
             End If
             Using imgStream As Stream = File.OpenRead(INI_File.GetString("Foto", "Vendodhja", "(none)"))
-                pbLogo.Image = Image.FromStream(imgStream)
+                pbLogo.Image = New Bitmap(Image.FromStream(imgStream))
             End Using
         Catch ex As Exception
             ' Any load failure also falls back to logo 5, and a failure there is ignored.
             Try
                 Using imgStream As Stream = File.OpenRead(RoamingAppData + "\FolderData\Logo\5.JPG")
-                    pbLogo.Image = Image.FromStream(imgStream)
+                    pbLogo.Image = New Bitmap(Image.FromStream(imgStream))
                 End Using
             Catch : End Try
         End Try
@@ -83,9 +83,11 @@ Public Class frmNryshoLogon
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         Try
             Using imgStream As Stream = File.OpenRead(OpenFileDialog1.FileName)
-                pbLogo.Image = Image.FromStream(imgStream)
+                pbLogo.Image = New Bitmap(Image.FromStream(imgStream))
             End Using
         Catch
+            ' A file that is no picture is not kept for Save.
+            OpenFileDialog1.FileName = ""
             Exit Sub
         End Try
     End Sub
@@ -107,7 +109,7 @@ Public Class frmNryshoLogon
             End If
 
             Using imgStream As Stream = File.OpenRead(RoamingAppData + "\FolderData\Logo\" + INI_File.GetString("NrFoto", "nr", "(none)") + ".JPG")
-                pbLogo.Image = Image.FromStream(imgStream)
+                pbLogo.Image = New Bitmap(Image.FromStream(imgStream))
             End Using
 
         Catch : End Try
@@ -126,7 +128,7 @@ Public Class frmNryshoLogon
                 INI_File.WriteString("NrFoto", "nr", INI_File.GetString("NrFoto", "nr", "(none)") - 1)
             End If
             Using imgStream As Stream = File.OpenRead(RoamingAppData + "\FolderData\Logo\" + INI_File.GetString("NrFoto", "nr", "(none)") + ".JPG")
-                pbLogo.Image = Image.FromStream(imgStream)
+                pbLogo.Image = New Bitmap(Image.FromStream(imgStream))
             End Using
         Catch : End Try
 

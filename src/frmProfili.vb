@@ -20,10 +20,10 @@ Public Class frmProfili
                 For Each cam As Camera In Touchless.Cameras
                     Me.cmbKamera.Items.Add(cam)
                 Next
-                ' The stored camera index is read back as text and converted implicitly. If it
-                ' exceeds nrKamera, the first camera is used instead.
-                If nrKamera >= INI_File.GetString("Kamera", "nr", "(none)") Then
-                    cmbKamera.SelectedIndex = INI_File.GetString("Kamera", "nr", "(none)")
+                ' The stored camera index is read back as text and converted implicitly; with none
+                ' stored it is 0. If it is not below nrKamera, the first camera is used instead.
+                If nrKamera > INI_File.GetString("Kamera", "nr", "0") Then
+                    cmbKamera.SelectedIndex = INI_File.GetString("Kamera", "nr", "0")
                 Else
                     cmbKamera.SelectedIndex = 0
                 End If
@@ -67,11 +67,11 @@ Public Class frmProfili
                     Me.lblkorniza.Visible = True
                     Me.lblkorniza.Enabled = True
                     Using fs As Stream = File.OpenRead(RoamingAppData & "\FolderData\Fotot\" & foto)
-                        Me.picRuaj.Image = Image.FromStream(fs)
+                        Me.picRuaj.Image = New Bitmap(Image.FromStream(fs))
                     End Using
                 Else
                     Using fs As Stream = File.OpenRead(RoamingAppData & "\FolderData\Fotot\klient.jpg")
-                        Me.picRuaj.Image = Image.FromStream(fs)
+                        Me.picRuaj.Image = New Bitmap(Image.FromStream(fs))
                     End Using
                 End If
                 ' 0 means no new capture is pending, so the save handler writes no image file.
@@ -97,14 +97,18 @@ Public Class frmProfili
             Dim x As Integer = Me.Width
             Dim customerwidth As Integer = 248
             Me.lblProfiliIKlientit.Left = (x / 2) - (customerwidth / 2)
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, kujdes)
         End Try
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Timer1 runs every 1 ms. It does nothing until a camera is selected.
         If cmbKamera.Text = "" Then Exit Sub
+        ' Each frame is a new bitmap, so the one before is released.
+        Dim previous As Image = Me.picFotografo.Image
         Me.picFotografo.Image = Touchless.CurrentCamera.GetCurrentImage()
+        If previous IsNot Nothing Then previous.Dispose()
     End Sub
 
     ''' <summary>

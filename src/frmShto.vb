@@ -25,7 +25,7 @@ Public Class frmShto
                 picRuaj.Visible = True
 
                 Using s As System.IO.Stream = System.IO.File.OpenRead(RoamingAppData & "\FolderData\Fotot\klient.jpg")
-                    picRuaj.Image = Image.FromStream(s)
+                    picRuaj.Image = New Bitmap(Image.FromStream(s))
                 End Using
                 'Shtimi i fotos default klient.jpg
 
@@ -37,11 +37,12 @@ Public Class frmShto
                     cmbKamera.Items.Add(cam)
                 Next
 
-                ' A stored value that is not numeric throws here, and the outer Catch then skips
-                ' the rest of Load, including the connection string.
-                If nrKamera > INI_File.GetString("Kamera", "nr", "(none)") Then
+                ' With no value stored the first camera is taken. A stored value that is not
+                ' numeric throws here, and the outer Catch then shows the error and skips the rest
+                ' of Load, including the connection string.
+                If nrKamera > INI_File.GetString("Kamera", "nr", "0") Then
                     'nese kamera fillestarre (INI_File.GetString("Kamera", "nr", "(none)")  eshte me e vogel se numri total i kamerave 
-                    cmbKamera.SelectedIndex = INI_File.GetString("Kamera", "nr", "(none)")
+                    cmbKamera.SelectedIndex = INI_File.GetString("Kamera", "nr", "0")
                 Else
                     cmbKamera.SelectedIndex = 0
 
@@ -74,6 +75,7 @@ Public Class frmShto
             'do te rendit ne qender labelin lblKlientIRi
             lblKlientIRi.Left = gjeresiaEkraniPleqes / 2 - gjysma / 2
         Catch moTeHaje As Exception
+            MsgBox(moTeHaje.Message, MsgBoxStyle.Exclamation, kujdes)
         End Try
     End Sub
 
@@ -84,7 +86,10 @@ Public Class frmShto
         If cmbKamera.Text = "" Then
 
         Else
+            ' Each frame is a new bitmap, so the one before is released.
+            Dim previous As Image = picFotografo.Image
             picFotografo.Image = Touchless.CurrentCamera.GetCurrentImage
+            If previous IsNot Nothing Then previous.Dispose()
         End If
 
     End Sub
@@ -286,7 +291,7 @@ Public Class frmShto
                 picRuaj.Visible = True
 
                 Using s As System.IO.Stream = System.IO.File.OpenRead(RoamingAppData & "\FolderData\Fotot\klient.jpg")
-                    picRuaj.Image = Image.FromStream(s)
+                    picRuaj.Image = New Bitmap(Image.FromStream(s))
                 End Using
                 'Shtimi i fotos default klient.jpg
 

@@ -101,6 +101,7 @@ Public Class frmPrinto
             dataGrid.TableStyles(0).GridColumnStyles(4).HeaderText = "Paid Until"
 
         Catch ex As Exception
+            con.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub

@@ -121,5 +121,33 @@ Public Class DataTests
             End Sub)
         Assert.Equal(importError, Notices.Last())
         Assert.Equal(1, Rows("SELECT * FROM klient").Rows.Count)
+
+        ' A zip whose database fails to unpack is reported, and the data stays as it was.
+        Dim damaged As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".zip")
+        Using zip As New Ionic.Zip.ZipFile() With {.CompressionLevel = Ionic.Zlib.CompressionLevel.None}
+            zip.AddEntry("db1.mdb", New String("x"c, 1000))
+            zip.Save(damaged)
+        End Using
+        Dim bytes As Byte() = File.ReadAllBytes(damaged)
+        bytes(500) = AscW("y"c)
+        File.WriteAllBytes(damaged, bytes)
+        FileAnswer = damaged
+        Notices.Clear()
+        Run(Sub()
+                Forms.MainWindow.ImportoTeDhenatSiToolStripMenuItem.PerformClick()
+                Forms.dboxImport.btnPO.PerformClick()
+            End Sub)
+        Assert.StartsWith(importError, Assert.Single(Notices))
+        Assert.Equal({"Ana"}, Rows("SELECT Emer FROM klient").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
+        Assert.Equal(3, Directory.GetFiles(Data & "Fotot").Length)
+
+        ' An export that can't read the photo folder says so, and writes no zip.
+        Directory.Delete(Data & "Fotot", True)
+        Dim failed As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".zip")
+        FileAnswer = failed
+        Notices.Clear()
+        Run(Sub() Forms.MainWindow.EksportoTeDhenatToolStripMenuItem.PerformClick())
+        Assert.Single(Notices)
+        Assert.False(File.Exists(failed))
     End Sub
 End Class

@@ -19,6 +19,15 @@ Public Class MembersTests
         Assert.Equal("ADDED", history.Rows(0)("VEPRIMI"))
         Assert.Equal("Ben", history.Rows(0)("emer"))
         Assert.Equal(klientiUShtua, Notices.Last())
+
+        ' With no camera stored yet, the add form takes the first one and loads to its end.
+        File.WriteAllLines(Data & "test.ini", File.ReadAllLines(Data & "test.ini").Where(Function(l) l <> "[Kamera]" AndAlso l <> "nr=0").ToArray())
+        Run(Sub()
+                Forms.MainWindow.ShtoToolStripMenuItem.PerformClick()
+                Assert.Equal(0, Forms.frmShto.cmbKamera.SelectedIndex)
+                Assert.Equal("0", Forms.frmShto.cmbMuaj.Text)
+                AssertEachFrameIsReleased(Forms.frmShto.Timer1, Forms.frmShto.picFotografo)
+            End Sub)
     End Sub
 
     <Fact>
@@ -134,6 +143,15 @@ Public Class MemberChangesTests
                 Forms.frmProfili.btnRuajNdryshimet.PerformClick()
             End Sub)
         Assert.Equal(New Date(2026, 2, 10), Rows("SELECT * FROM klient WHERE ID = 2").Rows(0)("Paguar_deri"))
+
+        ' A stored camera number as high as the count of cameras gives the first camera.
+        INI_File.WriteString("Kamera", "nr", "1")
+        Run(Sub()
+                OpenProfileOf(0)
+                Assert.Equal("Anita", Forms.frmProfili.txtEmer.Text)
+                Assert.Equal(0, Forms.frmProfili.cmbKamera.SelectedIndex)
+                AssertEachFrameIsReleased(Forms.frmProfili.Timer1, Forms.frmProfili.picFotografo)
+            End Sub)
     End Sub
 
     <Fact>

@@ -128,6 +128,16 @@ Public Module Ui
         Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, row))
     End Sub
 
+    ''' <summary>Runs a camera preview's timer twice: the first frame must be released for the second.</summary>
+    Public Sub AssertEachFrameIsReleased(ByVal timer As Windows.Forms.Timer, ByVal preview As PictureBox)
+        Dim tick As MethodInfo = GetType(Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        tick.Invoke(timer, {EventArgs.Empty})
+        Dim first As Image = preview.Image
+        tick.Invoke(timer, {EventArgs.Empty})
+        Assert.NotSame(first, preview.Image)
+        Assert.Throws(Of ArgumentException)(Function() first.Width)
+    End Sub
+
     ''' <summary>Adds a member through the add form, as a user types one in.</summary>
     Public Sub AddMember(ByVal name As String, ByVal surname As String, ByVal registered As Date, ByVal months As Integer, ByVal days As Integer, Optional ByVal capture As Boolean = False)
         Run(Sub()
