@@ -37,7 +37,7 @@ Public Class MainWindow
         frmFshij.Show()
         Touchless.Dispose()
     End Sub
-    Private Sub ModifikoKlientToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShikotegjitheToolStripMenuItem.Click
+    Private Sub ShikotegjitheToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShikotegjitheToolStripMenuItem.Click
         closeChilds()
         frmModifiko.MdiParent = Me
         frmModifiko.Width = Me.Width
@@ -55,7 +55,7 @@ Public Class MainWindow
         Touchless.Dispose()
     End Sub
 
-    Private Sub RuajTeDhenatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EksportoTeDhenatToolStripMenuItem.Click
+    Private Sub EksportoTeDhenatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EksportoTeDhenatToolStripMenuItem.Click
         SaveFileDialog1.InitialDirectory = RoamingAppData
         ' This replaces the designer's default file name each time. MMM uses the month
         ' abbreviation of the current culture.
@@ -89,7 +89,7 @@ Public Class MainWindow
     ''' <summary>
     ''' The start page is shown before the import box, so the box opens above it.
     ''' </summary>
-    Private Sub RuajSiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportoTeDhenatSiToolStripMenuItem.Click
+    Private Sub ImportoTeDhenatSiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportoTeDhenatSiToolStripMenuItem.Click
         closeChilds()
         If Me.IsMdiContainer Then
             frmMbarimAbonimi.MdiParent = Me
@@ -123,7 +123,7 @@ Public Class MainWindow
         Touchless.Dispose()
     End Sub
 
-    Private Sub InfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Info2ToolStripMenuItem.Click
+    Private Sub Info2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Info2ToolStripMenuItem.Click
         closeChilds()
         frmInfo.MdiParent = Me
         frmInfo.Width = Me.Width

@@ -1,6 +1,6 @@
 Public Class frmInfo
 
-    Private Sub frmAutor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.BackColor = NgjyraSfondit
 

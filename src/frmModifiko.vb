@@ -1,6 +1,6 @@
 Public Class frmModifiko
 
-    Private Sub frmKerko_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmModifiko_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Language()
         DataGridView1.Width = Me.Width - 100
         ' Assigning the Double result to Integer rounds it. With width 1362 and label width 244:

@@ -45,7 +45,7 @@ Public Class frmNryshoLogon
         End Try
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRuaj.Click
+    Private Sub btnRuaj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRuaj.Click
         Try
             ' A picked file always wins over a bundled logo, so the bundled-logo flag is cleared
             ' first.

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports TouchlessLib
 Public Class frmProfili
-    Private Sub frmModifiko_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmProfili_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Centers the title on the form. Integer conversion of "/" rounds half-values to even.
         Dim middle As Integer = Me.Width / 2
         Dim halfWidth As Integer = Me.lblProfiliIKlientit.Width / 2
@@ -164,7 +164,7 @@ Public Class frmProfili
         End If
     End Sub
 
-    Private Sub btnRuajNdryshimet_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRuajNdryshimet.Click
+    Private Sub btnRuajNdryshimet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRuajNdryshimet.Click
         If Me.txtEmer.Text = "" OrElse Me.txtMbiemer.Text = "" Then
             MsgBox(CStr(plotesoTeDhenat), MsgBoxStyle.Exclamation, kujdes)
             Exit Sub

@@ -13,7 +13,7 @@ Public Class frmPrinto
     Dim sql As String = String.Empty
     Dim ds As DataSet
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrinto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim MyWidth, MyWidth1 As Integer
         Dim MyHeight, MyHeigth1 As Integer
