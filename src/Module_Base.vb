@@ -101,7 +101,7 @@ Module Module_Base
         Dim tabeleKlienti As New DataTable
         Dim dset As New DataSet()
         dset.Tables.Add(tabeleKlienti)
-        Dim sqlda As New OleDbDataAdapter
+        Dim sqlda As OleDbDataAdapter
         con.Open()
         sqlda = New OleDbDataAdapter("Select MAX(ID) from klient", con)
         sqlda.Fill(tabeleKlienti)
@@ -116,7 +116,7 @@ Module Module_Base
         Dim dset As New DataSet
         dset.Tables.Add(tabeleHistoria)
 
-        Dim sqlda As New OleDbDataAdapter
+        Dim sqlda As OleDbDataAdapter
         con.Open()
         sqlda = New OleDbDataAdapter("SELECT * from historia ", con)
         sqlda.Fill(tabeleHistoria)
@@ -130,7 +130,7 @@ Module Module_Base
         Dim tabeleHistoria As New DataTable
         Dim dset As New DataSet
         dset.Tables.Add(tabeleHistoria)
-        Dim sqlda As New OleDbDataAdapter
+        Dim sqlda As OleDbDataAdapter
         con.Open()
         ' The DELETE runs through Fill and returns no rows, so the grid is left bound to an empty
         ' table.
@@ -144,7 +144,7 @@ Module Module_Base
         Dim tabeleKlienti As New DataTable
         Dim dset As New DataSet
         dset.Tables.Add(tabeleKlienti)
-        Dim sqlda As New OleDbDataAdapter
+        Dim sqlda As OleDbDataAdapter
 
         con.Open()
         sqlda = New OleDbDataAdapter("Select * from klient WHERE ID = ?", con)
@@ -153,10 +153,7 @@ Module Module_Base
         sqlda.SelectCommand.Parameters.AddWithValue("?", CLng(idHistoria))
         sqlda.Fill(tabeleKlienti)
         con.Close()
-        Dim i As Integer = tabeleKlienti.Rows.Count
-
-
-        nr = i
+        nr = tabeleKlienti.Rows.Count
         ' When no member has that ID, nr is 0 and the globals keep their earlier values.
         If nr <> 0 Then
 
@@ -185,7 +182,7 @@ Module Module_Base
         Dim tabeleklienti As New DataTable
         Dim dset As New DataSet
         dset.Tables.Add(tabeleklienti)
-        Dim sqlda As New OleDbDataAdapter
+        Dim sqlda As OleDbDataAdapter
 
         con.Open()
         sqlda = New OleDbDataAdapter("Select * from klient", con)
@@ -199,7 +196,7 @@ Module Module_Base
         Dim tabeleklienti As New DataTable
         Dim dset As New DataSet
         dset.Tables.Add(tabeleklienti)
-        Dim sqlda As New OleDbDataAdapter
+        Dim sqlda As OleDbDataAdapter
 
         con.Open()
         ' date() has no time part, so a member paid up to today already counts as unpaid.
@@ -229,7 +226,7 @@ Module Module_Base
         Dim dset As New DataSet()
         dset.Tables.Add(tabeleklienti)
 
-        Dim sqlda As New OleDbDataAdapter
+        Dim sqlda As OleDbDataAdapter
         con.Open()
         sqlda = New OleDbDataAdapter("Select * from klient ", con)
         sqlda.Fill(tabeleklienti)
@@ -250,7 +247,7 @@ Module Module_Base
         ' The shared default photos are kept. Any other photo file is removed with the member.
         If foto = "klient.jpg" Or foto = "1.jpg" Then
         Else
-            Dim del = RoamingAppData + "\FolderData\Fotot\" + (foto)
+            Dim del = RoamingAppData + "\FolderData\Fotot\" + foto
             If IO.File.Exists(del) Then
                 System.IO.File.Delete(del)
             End If
@@ -265,7 +262,7 @@ Module Module_Base
         Dim tabeleh As New DataTable
         Dim dseth As New DataSet()
         dseth.Tables.Add(tabeleh)
-        Dim sqldah As New OleDbDataAdapter
+        Dim sqldah As OleDbDataAdapter
         sqldah = New OleDbDataAdapter("Select * from historia", con)
         sqldah.Fill(tabeleh)
 

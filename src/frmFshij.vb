@@ -69,7 +69,6 @@ Public Class frmFshij
         dt = New DataTable
         ds = New DataSet
         ds.Tables.Add(dt)
-        ad = New OleDb.OleDbDataAdapter
         con.Open()
         ' OLE DB binds the ? markers by position, so the parameters must stay in this order.
         ' Matching is exact, not partial.
@@ -95,12 +94,12 @@ Public Class frmFshij
         Try
             ' Cell positions 0-5 follow the column order of klient returned by Select *.
             index = DataGridView1.CurrentRow.Index
-            id = DataGridView1.Rows((e.RowIndex)).Cells(0).Value
-            emer = DataGridView1.Rows((e.RowIndex)).Cells(1).Value
-            mbiemer = DataGridView1.Rows((e.RowIndex)).Cells(2).Value
-            dtp = DataGridView1.Rows((e.RowIndex)).Cells(3).Value
-            paguar = DataGridView1.Rows((e.RowIndex)).Cells(4).Value
-            foto = DataGridView1.Rows((e.RowIndex)).Cells(5).Value
+            id = DataGridView1.Rows(e.RowIndex).Cells(0).Value
+            emer = DataGridView1.Rows(e.RowIndex).Cells(1).Value
+            mbiemer = DataGridView1.Rows(e.RowIndex).Cells(2).Value
+            dtp = DataGridView1.Rows(e.RowIndex).Cells(3).Value
+            paguar = DataGridView1.Rows(e.RowIndex).Cells(4).Value
+            foto = DataGridView1.Rows(e.RowIndex).Cells(5).Value
 
             ' The profile opens in delete mode, with delete and cancel shown and close hidden.
             My.Forms.frmFshijProfil.btnFshijKlient.Enabled = True

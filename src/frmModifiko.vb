@@ -46,7 +46,7 @@ Public Class frmModifiko
         Dim dt As New DataTable
         Dim ds As New DataSet
         ds.Tables.Add(dt)
-        Dim adp As New OleDb.OleDbDataAdapter
+        Dim adp As OleDb.OleDbDataAdapter
         con.Open()
         ' OleDb matches "?" parameters by position, so the two values bind to Emer then Mbiemer.
         ' Both get the same text, so a row shows if either name equals it exactly.

@@ -59,7 +59,7 @@ Public Class frmNryshoLogon
                 INI_File.WriteString("Foto", "Vendodhja", (RoamingAppData + "\FolderData\Logo\" + (INI_File.GetString("NrFoto", "nr", "(none)") & ".JPG")))
             Else
                 If OpenFileDialog1.FileName <> "" Then
-                    INI_File.WriteString("Foto", "Vendodhja", (OpenFileDialog1.FileName))
+                    INI_File.WriteString("Foto", "Vendodhja", OpenFileDialog1.FileName)
                 End If
             End If
             INI_File.WriteString("Emri", "Logo", txtLogo.Text)

@@ -77,7 +77,7 @@ Public Class frmProfili
                 ' 0 means no new capture is pending, so the save handler writes no image file.
                 ngarko = 0
             Catch ex As Exception
-                MsgBox(CStr(fotojaNukMundTeNgarkohet))
+                MsgBox(fotojaNukMundTeNgarkohet)
             End Try
 
             Me.dtpRegjistrim.Enabled = False
@@ -166,7 +166,7 @@ Public Class frmProfili
 
     Private Sub btnRuajNdryshimet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRuajNdryshimet.Click
         If Me.txtEmer.Text = "" OrElse Me.txtMbiemer.Text = "" Then
-            MsgBox(CStr(plotesoTeDhenat), MsgBoxStyle.Exclamation, kujdes)
+            MsgBox(plotesoTeDhenat, MsgBoxStyle.Exclamation, kujdes)
             Exit Sub
         End If
 
@@ -178,9 +178,8 @@ Public Class frmProfili
         Dim konekti = New DataTable
         Dim datasethistoria = New DataSet
         datasethistoria.Tables.Add(konekti)
-        Dim noRecords As Int32
 
-        Dim da = New OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter
         da = New OleDb.OleDbDataAdapter("Select * from historia", con)
         da.Fill(konekti)
 
@@ -265,7 +264,7 @@ Public Class frmProfili
                     ' day get the same name.
                     foto2 = DateTime.Now.ToString("hh-mm-ss_dd-MM-yy")
                     foto2 = Me.txtEmer.Text & "-" & Me.txtMbiemer.Text & "-" & foto2 & ".jpg"
-                    foto1 = foto2.ToString
+                    foto1 = foto2
                     modifiko = "UPDATE klient SET  Emer = ?" &
                                                " , Mbiemer = ?" &
                                                " , Data_e_Regjistrimit = ?" &
@@ -286,7 +285,7 @@ Public Class frmProfili
                     If foto = "1.jpg" Then
                         ' foto takes the new name, so a second save in this session overwrites
                         ' this file instead of making another row and file.
-                        foto = foto1.ToString
+                        foto = foto1
                         Try
                             picRuaj.Image.Save((RoamingAppData & "\FolderData\Fotot\" & foto).Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
                         Catch ex As Exception
@@ -301,7 +300,7 @@ Public Class frmProfili
             End If
             showitems()
             selektokerko()
-            MsgBox(CStr(ndryshimetURuajten), MsgBoxStyle.Information, "")
+            MsgBox(ndryshimetURuajten, MsgBoxStyle.Information, "")
             ' Releases the camera before this form is replaced.
             Touchless.Dispose()
         Catch ex As Exception

@@ -159,7 +159,7 @@ Public Class frmShto
             Dim dt As New DataTable
             Dim ds As New DataSet
             ds.Tables.Add(dt)
-            Dim da As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter
+            Dim da As OleDb.OleDbDataAdapter
             Dim com As OleDb.OleDbCommandBuilder
             da = New OleDb.OleDbDataAdapter("Select * from klient", con)
             da.Fill(dt)
@@ -198,7 +198,6 @@ Public Class frmShto
 
                 oraFormatMsSQL = txtEmer.Text & "-" & txtMbiemer.Text & "-" & oraFormatMsSQL
 
-                oraFormatMsSQL = oraFormatMsSQL.ToString
             End If
 
             row("Foto") = oraFormatMsSQL + ".jpg"
@@ -229,7 +228,7 @@ Public Class frmShto
             Dim dti As New DataTable
             Dim dss As New DataSet
             dss.Tables.Add(dti)
-            Dim dai As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter
+            Dim dai As OleDb.OleDbDataAdapter
             Dim comi As OleDb.OleDbCommandBuilder
             dai = New OleDb.OleDbDataAdapter("Select * from historia", con)
             dai.Fill(dti)

@@ -16,9 +16,9 @@ Public Class frmPrinto
     Private Sub frmPrinto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim MyWidth, MyWidth1 As Integer
-        Dim MyHeight, MyHeigth1 As Integer
-        Dim MyX, MyX1 As Integer
-        Dim MyY, MyY1 As Integer
+        Dim MyHeight As Integer
+        Dim MyX As Integer
+        Dim MyY As Integer
 
         ' Centres the grid horizontally and pins it to the top. For example, a form 1040 wide and
         ' a grid 662 wide give X = 520 - 331 = 189.
@@ -63,7 +63,6 @@ Public Class frmPrinto
             myDataTable = New DataTable
             myDataSet = New DataSet
             myDataSet.Tables.Add(myDataTable)
-            adpt = New OleDbDataAdapter
             con.Open()
             adpt = New OleDbDataAdapter("SELECT ID, Emer, Mbiemer, Data_e_Regjistrimit, Paguar_deri from klient ", con)
             adpt.Fill(myDataTable)
