@@ -9,7 +9,7 @@ Public Class frmFshij
         Try
             Language()
 
-            Dim huaX, zero, x, x1 As Integer
+            Dim huaX, y, x, x1 As Integer
             Dim pozF As Point
             DataGridView1.Width = Me.Width - 100
             ' Integer assignment rounds to even: a 1362-wide form and a 189-wide label give 681 -
@@ -18,8 +18,8 @@ Public Class frmFshij
             x1 = lblFshijKlient.Width / 2
             x = huaX - x1
 
-            zero = 9
-            pozF = New Point(x, zero)
+            y = 9
+            pozF = New Point(x, y)
 
             lblFshijKlient.Location = pozF
             btnAfishojiTeGjithe.Location = New System.Drawing.Point(DataGridView1.Width - 100, 84)

@@ -6,13 +6,13 @@ Public Class frmHistoria
         Call Language()
         DataGridView1.Width = Me.Width - 100
 
-        Dim x1, y1 As Integer
+        Dim x1, halfWidth As Integer
 
         'Qendrimi i labelit te sotem
         x1 = Me.Width / 2
-        y1 = lblHistoria.Width / 2
+        halfWidth = lblHistoria.Width / 2
 
-        lblHistoria.Location = New Point(x1 - y1, 9)
+        lblHistoria.Location = New Point(x1 - halfWidth, 9)
         btnFshijHistorine.Location = New Point((DataGridView1.Width - 123), 553)
 
         Me.BackColor = NgjyraSfondit

@@ -18,7 +18,6 @@ Public Class frmMbarimAbonimi
             Dim picFoto(dt.Rows.Count) As PictureBox
             Dim lblen(dt.Rows.Count) As Label
             Dim lblms(dt.Rows.Count) As Label
-            Dim lblp(dt.Rows.Count) As Label
             Dim l1(dt.Rows.Count) As Label
             Dim l2(dt.Rows.Count) As Label
             Dim l3(dt.Rows.Count) As Label

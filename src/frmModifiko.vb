@@ -10,14 +10,14 @@ Public Class frmModifiko
         Dim w2 As Integer
         w2 = pointx - w1
 
-        Dim x1 As Integer = 9
-        lblModifikoKlient.Location = New Point(w2, x1)
+        Dim y As Integer = 9
+        lblModifikoKlient.Location = New Point(w2, y)
         btnAfishojiTeGjithe.Location = New Point(DataGridView1.Width - 100, 84)
 
         Me.BackColor = NgjyraSfondit
         con.ConnectionString = "provider = microsoft.jet.oledb.4.0; data source = " & RoamingAppData & "\FolderData\db1.mdb"
 
-        ' krijojme kolonat ne tabel / krijojme kolonat ne tabel / krijojme kolonat ne tabel
+        ' krijojme kolonat ne tabel
         showitems()
         selektokerko()
         DataGridView1.Columns(5).Visible = False

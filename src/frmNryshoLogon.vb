@@ -136,13 +136,13 @@ Public Class frmNryshoLogon
 
     Private Sub pb_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles pb.Resize
         gboxNdryshoLogon.BackColor = NgjyraSfondit
-        Dim frmWidht As Integer = Me.Width
+        Dim frmWidth As Integer = Me.Width
         Dim frmHeight As Integer = Me.Height
         ' 444 and 272 are the designer size of gboxNdryshoLogon; pb fills the form, so its resize
         ' re-centres the box.
-        Dim RegWidth1 As Integer = 444
-        Dim RegHeight1 As Integer = 272
-        gboxNdryshoLogon.Left = (frmWidht / 2) - (RegWidth1 / 2)
-        gboxNdryshoLogon.Top = (frmHeight / 2) - (RegHeight1 / 2)
+        Dim boxWidth As Integer = 444
+        Dim boxHeight As Integer = 272
+        gboxNdryshoLogon.Left = (frmWidth / 2) - (boxWidth / 2)
+        gboxNdryshoLogon.Top = (frmHeight / 2) - (boxHeight / 2)
     End Sub
 End Class
