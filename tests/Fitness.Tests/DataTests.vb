@@ -41,8 +41,9 @@ Public Class DataTests
             Exec("INSERT INTO klient (Emer, Mbiemer, Data_e_Regjistrimit, Paguar_deri, Foto) VALUES ('Name" & i & "', 'Surname', '2026-01-01 00:00:00', '" & New Date(2027, 12, 1).AddDays(i).ToString("yyyy-MM-dd HH:mm:ss") & "', '1.jpg')")
         Next
         Dim output As String = Environment.GetEnvironmentVariable("PDF_OUT")
-        Dim earlier As String() = If(Directory.Exists(output), Directory.GetFiles(output), {})
-        Dim before As Integer = earlier.Length
+        ' cups-pdf names a file after the job's number, which starts again when cups's state is new.
+        Dim started As Date = Date.Now.AddSeconds(-1)
+        Dim printed As String() = {}
         Dim pages As Integer = 0
         Run(Sub()
                 Forms.MainWindow.PrintoToolStripMenuItem.PerformClick()
@@ -55,13 +56,13 @@ Public Class DataTests
                 Assert.True(pages >= 2)
             End Sub)
         Dim waited As Integer = 0
-        While (Not Directory.Exists(output) OrElse Directory.GetFiles(output).Length = before) AndAlso waited < 30000
+        While printed.Length = 0 AndAlso waited < 30000
             Threading.Thread.Sleep(500)
             waited += 500
+            If Directory.Exists(output) Then printed = Directory.GetFiles(output).Where(Function(f) File.GetLastWriteTime(f) >= started).ToArray()
         End While
-        Assert.Equal(before + 1, Directory.GetFiles(output).Length)
         ' Every row once, with its last column whole, on the printed pages.
-        Dim pdf As String = Directory.GetFiles(output).Except(earlier).Single()
+        Dim pdf As String = Assert.Single(printed)
         Dim text As String = ""
         For tries As Integer = 1 To 20
             Dim pdftotext As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})

@@ -51,7 +51,8 @@ Public Class LicenceTests
             program.WaitForExit()
             Assert.Equal(0, program.ExitCode)
         End Using
-        Assert.Equal("", File.ReadAllText(output))
+        ' Mono prints this line at random when it starts, as it reads Xlib's pointer answer as a bool.
+        Assert.Equal("", File.ReadAllText(output).Replace("Could not set X locale modifiers" & vbLf, ""))
     End Sub
 
     <Fact>

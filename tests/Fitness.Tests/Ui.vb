@@ -16,6 +16,7 @@ Public Module Ui
     Public ReadOnly Data As String = RoamingAppData & "\FolderData\"
     Private ReadOnly Database As String = "Data Source=" & (Data & "db1.mdb").Replace("\", "/")
     Private pump As Form
+    Private previewShown As Form
     Private ReadOnly ready As New ManualResetEvent(False)
     Private ReadOnly work As New Concurrent.ConcurrentQueue(Of Action)
 
@@ -80,9 +81,14 @@ Public Module Ui
             If f.GetType().Name = "MessageBoxForm" Then
                 Notices.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.Close()
-            ElseIf TypeOf f Is PrintPreviewDialog Then
-                CType(f, PrintPreviewDialog).PrintPreviewControl.Refresh()
-                f.Close()
+            ElseIf TypeOf f Is PrintPreviewDialog AndAlso f IsNot previewShown Then
+                ' Drawn outside this tick, so that a message box the preview shows is answered.
+                previewShown = f
+                f.BeginInvoke(Sub()
+                                  CType(f, PrintPreviewDialog).PrintPreviewControl.Refresh()
+                                  f.Close()
+                                  previewShown = Nothing
+                              End Sub)
             ElseIf f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" Then
                 If FileAnswer Is Nothing Then
                     f.Close()
